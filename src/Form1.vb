@@ -322,6 +322,7 @@ Public Class Form1
 
         ' Gates the speed announcements in Timer4. CheckBox2 changes it later, also during a test.
         activation_son_memoire = vitesseaudio
+        CheckBox2.Checked = (vitesseaudio = 1)
 
 
         key = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("VMAE")

@@ -131,4 +131,16 @@ Module Module1
 
     Friend mini5, mini10, mini21, mini42 As Integer
 
+    ''' <summary>
+    ''' Name of the running Windows version, kept in versionwindows. Windows XP is NT 5.1; any other
+    ''' system gives the version string of Environment.OSVersion.
+    ''' </summary>
+    Function getVersion() As String
+        With Environment.OSVersion
+            versionwindows = .VersionString
+            If .Platform = PlatformID.Win32NT And .Version.Major = 5 And .Version.Minor = 1 Then versionwindows = "Windows XP"
+        End With
+        Return versionwindows
+    End Function
+
 End Module

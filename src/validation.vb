@@ -1,0 +1,3 @@
+Public Class validation
+
+End Class

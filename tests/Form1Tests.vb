@@ -12,7 +12,7 @@ Public Class Form1Tests
                 Assert.Equal("20", Forms.Form1.Label13.Text)
                 Assert.False(Forms.Form1.Button7.Visible)
                 Tic(Forms.Form1.Timer1)
-                Assert.Equal(Now.ToString.Length, Forms.Form1.ToolStripStatusLabel3.Text.Length)
+                Assert.InRange(CDate(Forms.Form1.ToolStripStatusLabel3.Text), Now.AddSeconds(-5), Now)
 
                 Forms.Form1.NumericUpDown1.Value = 300
                 Forms.Form1.NumericUpDown2.Value = 12

@@ -639,18 +639,18 @@ Public Class Form1
     Private Sub Button3_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
 
         ' reinitialisattion du test
+        If My.Settings.langue = "FR" Then msg = "Voulez vous arreter le test"
+        If My.Settings.langue = "ES" Then msg = "Usted desea parar la prueba"
+        If My.Settings.langue = "EN" Then msg = "Do you want to stop the test?"
         If vocal = 1 Then
 
             If My.Settings.langue = "FR" Then
                 My.Computer.Audio.Play("resources/fr/arrettest.wav", AudioPlayMode.WaitToComplete)
 
-                msg = "Voulez vous arreter le test"
-
 
             End If
             If My.Settings.langue = "ES" Then
                 My.Computer.Audio.Play("resources/es/arrettest.wav", AudioPlayMode.WaitToComplete)
-                msg = "Usted desea parar la prueba"
 
             End If
         End If

@@ -63,6 +63,11 @@ Module Ecran
     End Sub
 
     ''' <summary>
+    ''' The text of the last message box that Repondre answered, as Mono's box holds it.
+    ''' </summary>
+    Friend Question As String
+
+    ''' <summary>
     ''' Clicks a button and answers the message box it opens; gives back the box's title.
     ''' </summary>
     Function Repondre(ByVal bouton As Button, ByVal reponse As DialogResult) As String
@@ -73,6 +78,7 @@ Module Ecran
                                           If fenetre.Modal Then
                                               guetteur.Stop()
                                               titre = fenetre.Text
+                                              Question = fenetre.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(fenetre)
                                               fenetre.DialogResult = reponse
                                               Exit For
                                           End If

@@ -73,7 +73,7 @@ Public Class Form1Tests
     Sub L_arret_demande_confirmation_puis_remet_tout_a_zero()
         Sur(Sub()
                 Settings.langue = "FR"
-                Settings.vocal = "1"
+                Settings.vocal = "0"
                 Demarrer()
                 Dim f = Forms.Form1
                 f.Button2.PerformClick()
@@ -81,6 +81,7 @@ Public Class Form1Tests
                 Tic(f.Timer4)
 
                 Assert.Equal("Attention", Repondre(f.Button3, DialogResult.No))
+                Assert.Equal("Voulez vous arreter le test", Question)
                 Assert.True(f.Timer2.Enabled)
                 Assert.Equal("20", f.Label15.Text)
 
@@ -92,6 +93,11 @@ Public Class Form1Tests
                 Assert.True(f.Button2.Enabled)
                 Assert.True(f.NumericUpDown1.Enabled)
                 Assert.Equal(0, test)
+
+                Settings.langue = "EN"
+                f.Button2.PerformClick()
+                Repondre(f.Button3, DialogResult.No)
+                Assert.Equal("Do you want to stop the test?", Question)
             End Sub)
     End Sub
 

@@ -80,7 +80,6 @@ Public Class Form4
 
         vocal = My.Settings.vocal
         vitesseaudio = My.Settings.vitesseaudio
-        activation_son_memoire = vitesseaudio
         Form1.CheckBox2.Checked = (vitesseaudio = 1)
     End Sub
 

@@ -1,6 +1,3 @@
-Imports System.Reflection
-Imports System.Threading
-
 ''' <summary>
 ''' Runs the tests on one window thread, as the program runs: Visual Basic keeps one default
 ''' instance of each form per thread, and the forms reach each other through them.

@@ -1,5 +1,3 @@
-Imports Microsoft.Win32
-
 ''' <summary>
 ''' The preferences, activation, registration and information windows, opened from the main window.
 ''' </summary>

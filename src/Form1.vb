@@ -405,7 +405,6 @@ Public Class Form1
 
         ' Rounded to one decimal, the same value Label22 shows.
         valeur_vitesse_pour_son = CDbl(Format(vitesse_instantannee, "##.#"))
-        ConvertirSecondes(i)
         ' i counts Timer2 ticks, so the shown time is the number of ticks seen.
         Label16.Text = ConvertirSecondes(i)
 
@@ -945,7 +944,7 @@ Public Class Form1
         OpenFileDialog1.ShowDialog()
         fichier_participants = OpenFileDialog1.FileName
         Dim currentloc As Boolean = System.IO.File.Exists(fichier_participants)
-        If currentloc.ToString Then
+        If currentloc Then
             Try
 
                 Dim sr As IO.StreamReader = New IO.StreamReader(fichier_participants)
